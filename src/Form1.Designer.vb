@@ -23,8 +23,8 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        Me.Panel1 = New System.Windows.Forms.Panel
-        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.ExitButton = New System.Windows.Forms.Panel
+        Me.MinimizeButton = New System.Windows.Forms.Panel
         Me.TitleBar = New System.Windows.Forms.Panel
         Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer
         Me.PlayList = New System.Windows.Forms.ListBox
@@ -35,21 +35,21 @@ Partial Class Form1
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'Panel1
+        'ExitButton
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.Location = New System.Drawing.Point(389, 5)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(21, 28)
-        Me.Panel1.TabIndex = 0
+        Me.ExitButton.BackColor = System.Drawing.Color.Transparent
+        Me.ExitButton.Location = New System.Drawing.Point(389, 5)
+        Me.ExitButton.Name = "ExitButton"
+        Me.ExitButton.Size = New System.Drawing.Size(21, 28)
+        Me.ExitButton.TabIndex = 0
         '
-        'Panel2
+        'MinimizeButton
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.Location = New System.Drawing.Point(365, 8)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(18, 25)
-        Me.Panel2.TabIndex = 1
+        Me.MinimizeButton.BackColor = System.Drawing.Color.Transparent
+        Me.MinimizeButton.Location = New System.Drawing.Point(365, 8)
+        Me.MinimizeButton.Name = "MinimizeButton"
+        Me.MinimizeButton.Size = New System.Drawing.Size(18, 25)
+        Me.MinimizeButton.TabIndex = 1
         '
         'TitleBar
         '
@@ -117,8 +117,8 @@ Partial Class Form1
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.PlayList)
         Me.Controls.Add(Me.AxWindowsMediaPlayer1)
-        Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.MinimizeButton)
+        Me.Controls.Add(Me.ExitButton)
         Me.Controls.Add(Me.TitleBar)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -130,8 +130,8 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ExitButton As System.Windows.Forms.Panel
+    Friend WithEvents MinimizeButton As System.Windows.Forms.Panel
     Friend WithEvents TitleBar As System.Windows.Forms.Panel
     Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
     Friend WithEvents PlayList As System.Windows.Forms.ListBox

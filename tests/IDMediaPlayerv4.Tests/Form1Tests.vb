@@ -65,8 +65,8 @@ Public Class Form1Tests
         Using form = ShownForm()
             Dim closed = False
             AddHandler form.FormClosed, Sub() closed = True
-            AssertSwaps(form.Panel1, Function() form.BackgroundImage, PlayerResources.Theme_Over_Exit, PlayerResources.Theme_Down_Exit, PlayerResources.Theme_Normal_Exit)
-            Raise(form.Panel1, "OnMouseClick", LeftButton)
+            AssertSwaps(form.ExitButton, Function() form.BackgroundImage, PlayerResources.Theme_Over_Exit, PlayerResources.Theme_Down_Exit, PlayerResources.Theme_Normal_Exit)
+            Raise(form.ExitButton, "OnMouseClick", LeftButton)
             Assert.True(closed)
         End Using
     End Sub
@@ -74,8 +74,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub MinimizeButtonSwapsTheSkinAndMinimizesTheForm()
         Using form = ShownForm()
-            AssertSwaps(form.Panel2, Function() form.BackgroundImage, PlayerResources.Theme_Over_Close, PlayerResources.Theme_Down_Close, PlayerResources.Theme_Normal_Close)
-            Raise(form.Panel2, "OnMouseClick", LeftButton)
+            AssertSwaps(form.MinimizeButton, Function() form.BackgroundImage, PlayerResources.Theme_Over_Close, PlayerResources.Theme_Down_Close, PlayerResources.Theme_Normal_Close)
+            Raise(form.MinimizeButton, "OnMouseClick", LeftButton)
             ' The window manager reports the new state a moment later.
             Dim deadline = Date.Now.AddSeconds(5)
             While form.WindowState <> FormWindowState.Minimized AndAlso Date.Now < deadline
